@@ -1,0 +1,22 @@
+Option Strict On
+Option Explicit On
+
+Imports pelnodexModComSpread
+
+Partial Public Class frmBohunQualify
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Load fires once, before the dialog is first shown, so the user never sees the controls
+    ''' before they are filled.
+    ''' </summary>
+    Private Sub frmBohunQualify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        SpreadSetCursor(Me)
+
+        ' The grid is set up before the values are filled in, so ValueSetting always works against
+        ' a prepared grid; keep this order.
+        sprInit()
+        ValueSetting()
+    End Sub
+
+End Class
