@@ -106,20 +106,15 @@ Namespace FarPoint.Win.Spread
         Public Property ForeColor As Color
     End Class
 
+    ''' <summary>Keyboard editing is not stood in for: the keystrokes and their actions are taken and
+    ''' left unused.</summary>
     Public Class Keystroke
-        Public ReadOnly Keys As Keys
-
         Public Sub New(keyCode As Keys, modifiers As Keys)
-            Keys = keyCode Or modifiers
         End Sub
     End Class
 
-    ''' <summary>The action that each keystroke starts.</summary>
     Public Class InputMap
-        Private ReadOnly actions As New Dictionary(Of Keys, SpreadActions)
-
         Public Sub Put(key As Keystroke, action As SpreadActions)
-            actions(key.Keys) = action
         End Sub
     End Class
 
@@ -292,8 +287,6 @@ Namespace FarPoint.Win.Spread
         Inherits Control
         Implements ISupportInitialize
 
-        Private ReadOnly inputMaps As New Dictionary(Of (InputMapMode, OperationMode), InputMap)
-
         Public Sub New()
             Cursor = Cursors.Cross
             BackColor = Color.White
@@ -309,7 +302,6 @@ Namespace FarPoint.Win.Spread
         Public ReadOnly Property Sheets As New List(Of SheetView)
 
         Public Sub SetInputMap(mode As InputMapMode, operation As OperationMode, map As InputMap)
-            inputMaps((mode, operation)) = map
         End Sub
 
         ''' <summary>Sets the pointer shown over the cells.</summary>
