@@ -47,7 +47,7 @@ Partial Public Class frmBohunQualify
                     v1.QL_medDTL(a) = Convert.ToString(i("qualificationList")(a).SelectToken("medDTL"))
 
                     With Me.sprQulify.Sheets(0)
-                        ' Columns are looked up by their header label, so the designer labels must
+                        ' Columns are looked up by their Tag, so the designer's Tag values must
                         ' match these strings exactly. Because the mapping is by name, column
                         ' order in the grid does not matter.
                         .Cells(a, .Columns.Item("순번").Index).Value = v1.QL_index(a)

@@ -18,7 +18,7 @@ Partial Public Class frmBohunQualify
                             ' Mid is 1-based, so this reads the second character of the item's
                             ' text as its code. The first item that matches wins, and if none
                             ' matches the current selection stays as it is.
-                            If Mid(item.ToString, 2, 1) = 4 Then '국가유공자1급
+                            If Mid(item.ToString, 2, 1) = "4" Then '국가유공자1급
                                 MainForm.cmbGongsang.selecteditem = MainForm.cmbGongsang.items(i)
                                 Exit For
                             End If
@@ -39,7 +39,7 @@ Partial Public Class frmBohunQualify
 
                         For i = 0 To MainForm.cmbGongsang.items.count - 1
                             Dim item As Object = MainForm.cmbGongsang.items(i)
-                            If Mid(item.ToString, 2, 1) = 4 Then '국가유공자1급
+                            If Mid(item.ToString, 2, 1) = "4" Then '국가유공자1급
                                 MainForm.cmbGongsang.selecteditem = MainForm.cmbGongsang.items(i)
                                 Exit For
                             End If
@@ -50,7 +50,7 @@ Partial Public Class frmBohunQualify
                     Case "해당없음" '지방유공자가 있을 경우 하단의 보훈대상자들만 정보 열람가능
                         For i = 0 To MainForm.cmbGongsang.items.count - 1
                             Dim item As Object = MainForm.cmbGongsang.items(i)
-                            If Mid(item.ToString, 2, 1) = 7 Then '지방유공자
+                            If Mid(item.ToString, 2, 1) = "7" Then '지방유공자
                                 MainForm.cmbGongsang.selecteditem = MainForm.cmbGongsang.items(i)
                                 Exit For
                             End If

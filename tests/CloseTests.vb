@@ -7,6 +7,7 @@ Public Class CloseTests
     <Fact>
     Public Sub Confirm_selects_the_code_4_item_and_returns_the_number()
         Dim caller As New CallerForm
+        caller.cmbGongsang.Items.Insert(0, "[B] 보훈대상자")
         Dim dlg = ShowDialog(SampleReply(), caller, Sub(d) d.btnConfirm.PerformClick())
 
         Assert.Equal("[4] 국가유공자 1급", caller.cmbGongsang.SelectedItem)
@@ -30,6 +31,7 @@ Public Class CloseTests
         reply(0)("qualificationList")(0)("pct") = rate
         If Not woundRows Then reply(0)("wondInfoList") = New JArray()
         Dim caller As New CallerForm
+        caller.cmbGongsang.Items.Insert(0, "[B] 보훈대상자")
 
         Dim dlg = ShowDialog(reply, caller, Sub(d) d.btnConfirm.PerformClick())
 
