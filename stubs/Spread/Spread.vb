@@ -176,12 +176,6 @@ Namespace FarPoint.Win.Spread
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(index As Integer) As Column
-            Get
-                Return items(index)
-            End Get
-        End Property
-
         ''' <summary>The first column whose Tag is tag, or Nothing where none is.</summary>
         Default Public ReadOnly Property Item(tag As String) As Column
             Get
