@@ -97,9 +97,6 @@ Partial Public Class frmBohunQualify
                 End Select
         End Select
 
-        ' This clears only the local reference. The sheet and its data stay with the control.
-        shtQulify = Nothing
-
         ' The number is copied before Close. FormClosed copies it again while CancelBool is False,
         ' so both paths give the same value.
         BohunNum = txtRdIBohun.Text
