@@ -6,10 +6,6 @@ Imports pelnodexModComSpread
 Partial Public Class frmBohunQualify
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Load fires once, before the dialog is first shown, so the user never sees the controls
-    ''' before they are filled.
-    ''' </summary>
     Private Sub frmBohunQualify_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SpreadSetCursor(Me)
 

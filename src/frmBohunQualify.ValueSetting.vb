@@ -12,18 +12,13 @@ Partial Public Class frmBohunQualify
     Private Sub ValueSetting()
         Dim resobj As JArray = JArray.Parse(responseData)
         Dim values As New ResponseValue
-        ' Every element must be a JSON object, or the cast in the loop fails.
         For Each element As JObject In resobj
             ' A missing key gives an empty string here. The block is then skipped and the grid
             ' keeps whatever rows it already had.
             values.qualificationList = Convert.ToString(element("qualificationList"))
 
             If values.qualificationList <> "" Then
-                ' An empty list gives -1: the arrays become empty, RowCount is set to 0 and the
-                ' loop body never runs. A list of 3 items gives 2, so the arrays hold 3 items.
                 Dim qlcnt As Integer = element("qualificationList").Count - 1
-                ' The arrays are sized to exactly this list. Every index from 0 to qlcnt is
-                ' rewritten below, so no value from an earlier element survives at a shown index.
                 ReDim Preserve values.QL_index(0 To qlcnt)
                 ReDim Preserve values.QL_veteransNo(0 To qlcnt)
                 ReDim Preserve values.QL_targetCategory(0 To qlcnt)

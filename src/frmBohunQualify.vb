@@ -62,35 +62,14 @@ Partial Public Class frmBohunQualify
     Friend WithEvents PictureBox6 As PictureBox
     Friend WithEvents Label6 As Label
     Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
-    ''' <summary>
-    ''' Public, unlike the other controls, so code outside this assembly can reach these buttons.
-    ''' Because they are WithEvents, assigning a new button to either field moves any Handles-bound
-    ''' handler onto the new instance.
-    ''' </summary>
     Public WithEvents btnConfirm As DevComponents.DotNetBar.ButtonX
     Public WithEvents btnExit As DevComponents.DotNetBar.ButtonX
 
-    ''' <summary>
-    ''' Typed Object, so any member used on it needs a cast or late binding. A wrong type or a
-    ''' missing member fails only at run time, not at compile time.
-    ''' </summary>
     Public MainForm As Object
-    ''' <summary>
-    ''' String fields start as Nothing, not "". A caller reading responseData or BohunNum must
-    ''' handle Nothing before parsing or comparing.
-    ''' </summary>
     Public responseData As String
     Public BohunNum As String
-    ''' <summary>
-    ''' A Boolean field starts False. A caller that reads it before anything assigns it sees False,
-    ''' and cannot tell that apart from a value that was really set.
-    ''' </summary>
     Public CancelBool As Boolean
 
-    ''' <summary>
-    ''' InitializeComponent must run before any control field is used. Until it returns, every
-    ''' WithEvents field here is Nothing.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -98,18 +77,11 @@ Partial Public Class frmBohunQualify
     'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Try/Finally makes sure the base Form releases its window handle and child controls
-        ' even if disposing the component container throws.
         Try
-            ' components stays Nothing when no component on the form needs a container, so it is
-            ' checked first. When disposing is False the call comes from the finalizer, and other
-            ' managed objects must not be touched then.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' This has to run last and on both paths. It disposes the child controls, so anything
-            ' that still reads a control must finish before this point.
             MyBase.Dispose(disposing)
         End Try
     End Sub
